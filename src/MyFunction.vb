@@ -24,7 +24,7 @@ Module MyFunction
    Function BinaryDe(ByVal inPuttext As String) 'Method for adding the deryption
         Dim Result As String = Nothing
         Dim digits As String = Text.RegularExpressions.Regex.Replace(inPuttext, "[^01]", "")
-        Dim Bytes As Byte() = New Byte(digits.Length / 8 - 1) {}
+        Dim Bytes As Byte() = New Byte(digits.Length \ 8 - 1) {}
         For i As Integer = 0 To Bytes.Length - 1
             Bytes(i) = Convert.ToByte(digits.Substring(i * 8, 8), 2)
         Next

@@ -51,7 +51,8 @@ Public Class main
                     bxCode.Text = (AESDecrypt(bxText.Text, bxKey.Text))
                     bxKey.Enabled = True
                 End If
-            Catch
+            Catch ex As Exception
+                bxCode.Text = ex.Message
             End Try
         End If
     End Sub
@@ -59,23 +60,25 @@ Public Class main
     Sub RSAencrypt()
         ' Create a new instance of the RSACryptoServiceProvider class 
         ' and automatically create a key-pair.
-        Dim RSAalg As New RSACryptoServiceProvider(cp)
-        ' Get the bytes to be encrypted from the string.
-        textbytes = encoder.GetBytes(TextToEncrypt)
-        ' Encrypt the bytes.
-        encryptedtextbytes = RSAalg.Encrypt(textbytes, True)
-        ' Get a string from the encrypted bytes.
-        encrypted = Convert.ToBase64String(encryptedtextbytes)
+        Using RSAalg As New RSACryptoServiceProvider(cp)
+            ' Get the bytes to be encrypted from the string.
+            textbytes = encoder.GetBytes(TextToEncrypt)
+            ' Encrypt the bytes.
+            encryptedtextbytes = RSAalg.Encrypt(textbytes, True)
+            ' Get a string from the encrypted bytes.
+            encrypted = Convert.ToBase64String(encryptedtextbytes)
+        End Using
     End Sub
 
     Sub RSAdecrypt()
-        Dim RSAalg As New RSACryptoServiceProvider(cp)
-        ' Get the encrypted bytes from the string.
-        encryptedtextbytes = Convert.FromBase64String(TextToDecrypt)
-        ' Decrypt the bytes.
-        textbytes = RSAalg.Decrypt(encryptedtextbytes, True)
-        ' Get a string from the decrypted bytes.
-        decrypted = encoder.GetString(textbytes)
+        Using RSAalg As New RSACryptoServiceProvider(cp)
+            ' Get the encrypted bytes from the string.
+            encryptedtextbytes = Convert.FromBase64String(TextToDecrypt)
+            ' Decrypt the bytes.
+            textbytes = RSAalg.Decrypt(encryptedtextbytes, True)
+            ' Get a string from the decrypted bytes.
+            decrypted = encoder.GetString(textbytes)
+        End Using
     End Sub
 #End Region
 

@@ -48,6 +48,7 @@ Public Class MainFormTests
             Dim code = Pick(f, "Meet at noon", "ASCII --> RSA")
             Assert.NotEqual("Meet at noon", code)
             Assert.Equal("Meet at noon", Pick(f, code, "RSA --> ASCII"))
+            Assert.NotEqual("Meet at noon", Pick(f, "not base64 !", "RSA --> ASCII"))
         End Using
     End Sub
 
