@@ -5,7 +5,7 @@ Module MyFunction
     Public AES As New AesCryptoServiceProvider()
     Public MD5 As New MD5CryptoServiceProvider
     Private TripleDes As New TripleDESCryptoServiceProvider()
-    Sub News(ByVal key As String)
+    Sub SetTripleDesKey(ByVal key As String)
         TripleDes.Key = TruncateHash(key, TripleDes.KeySize \ 8)
         TripleDes.IV = TruncateHash("", TripleDes.BlockSize \ 8)
     End Sub

@@ -37,10 +37,10 @@ Public Class main
                     RSAdecrypt()
                     bxCode.Text = decrypted
                 ElseIf btChange.Text.Contains("ASCII --> 3-DES") Then
-                    News(bxKey.Text)
+                    SetTripleDesKey(bxKey.Text)
                     bxCode.Text = (Stringto3DES(bxText.Text))
                 ElseIf btChange.Text.Contains("3-DES --> ASCII") Then
-                    News(bxKey.Text)
+                    SetTripleDesKey(bxKey.Text)
                     bxCode.Text = (DEStoString(bxText.Text))
                 ElseIf btChange.Text.Contains("ASCII --> MD5") Then
                     bxCode.Text = StringToMD5(bxText.Text)
