@@ -72,18 +72,18 @@ Module MyFunction
     Function AESEncrypt(ByVal stringToEncrypt As String, ByVal key As String) As String
         AES.Key = MD5Hash(key)
         AES.Mode = System.Security.Cryptography.CipherMode.ECB
-        Dim DESEncrypter As System.Security.Cryptography.ICryptoTransform = AES.CreateEncryptor
+        Dim AESEncrypter As System.Security.Cryptography.ICryptoTransform = AES.CreateEncryptor
         Dim Buffer As Byte() = System.Text.ASCIIEncoding.ASCII.GetBytes(stringToEncrypt)
-        Return Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+        Return Convert.ToBase64String(AESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
     End Function
 
     Function AESDecrypt(ByVal encryptedString As String, ByVal key As String) As String
         Try
             AES.Key = MD5Hash(key)
             AES.Mode = System.Security.Cryptography.CipherMode.ECB
-            Dim DESDecrypter As System.Security.Cryptography.ICryptoTransform = AES.CreateDecryptor
+            Dim AESDecrypter As System.Security.Cryptography.ICryptoTransform = AES.CreateDecryptor
             Dim Buffer As Byte() = Convert.FromBase64String(encryptedString)
-            Return System.Text.ASCIIEncoding.ASCII.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+            Return System.Text.ASCIIEncoding.ASCII.GetString(AESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
         Catch ex As Exception
             Return "DECRYPTION ERROR"
         End Try
