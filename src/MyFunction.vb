@@ -11,25 +11,21 @@ Module MyFunction
     End Sub
    Function BinaryEn(ByVal inPuttext As String) 'Method for adding the enryption
         Dim b As Byte
-        Dim Result As String = Nothing
         Dim sBuilder As New StringBuilder()
         Dim data As Byte() = ASCIIEncoding.ASCII.GetBytes(inPuttext)
         For Each b In data
             sBuilder.Append(Convert.ToString(b, 2).PadLeft(8, "0"c))
             sBuilder.Append(" ")
         Next
-        Result = sBuilder.ToString.Substring(0, sBuilder.ToString.Length - 1)
-        Return Result
+        Return sBuilder.ToString.Substring(0, sBuilder.ToString.Length - 1)
     End Function
    Function BinaryDe(ByVal inPuttext As String) 'Method for adding the deryption
-        Dim Result As String = Nothing
         Dim digits As String = Text.RegularExpressions.Regex.Replace(inPuttext, "[^01]", "")
         Dim Bytes As Byte() = New Byte(digits.Length \ 8 - 1) {}
         For i As Integer = 0 To Bytes.Length - 1
             Bytes(i) = Convert.ToByte(digits.Substring(i * 8, 8), 2)
         Next
-        Result = ASCIIEncoding.ASCII.GetString(Bytes)
-        Return Result
+        Return ASCIIEncoding.ASCII.GetString(Bytes)
     End Function
     Function StringToMD5(ByVal Content As String)
         Dim MD5 As New MD5CryptoServiceProvider()

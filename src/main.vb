@@ -38,17 +38,17 @@ Public Class main
                     bxCode.Text = decrypted
                 ElseIf btChange.Text.Contains("ASCII --> 3-DES") Then
                     SetTripleDesKey(bxKey.Text)
-                    bxCode.Text = (Stringto3DES(bxText.Text))
+                    bxCode.Text = Stringto3DES(bxText.Text)
                 ElseIf btChange.Text.Contains("3-DES --> ASCII") Then
                     SetTripleDesKey(bxKey.Text)
-                    bxCode.Text = (DEStoString(bxText.Text))
+                    bxCode.Text = DEStoString(bxText.Text)
                 ElseIf btChange.Text.Contains("ASCII --> MD5") Then
                     bxCode.Text = StringToMD5(bxText.Text)
                 ElseIf btChange.Text.Contains("ASCII --> AES-64") Then
-                    bxCode.Text = (AESEncrypt(bxText.Text, bxKey.Text))
+                    bxCode.Text = AESEncrypt(bxText.Text, bxKey.Text)
                     bxKey.Enabled = True
                 ElseIf btChange.Text.Contains("AES-64 --> ASCII") Then
-                    bxCode.Text = (AESDecrypt(bxText.Text, bxKey.Text))
+                    bxCode.Text = AESDecrypt(bxText.Text, bxKey.Text)
                     bxKey.Enabled = True
                 End If
             Catch ex As Exception
